@@ -38,8 +38,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub StatusTimerShowsTheDriveAndClearsWhenItGoes()
         ' 12.3 is &H4144CCCD: its low word reads as a negative register.
-        Dim drive As New DriveProcess("4001=52429", "4002=16708", "4003=9", "4004=32768", "4005=5", "4008=129")
-        Using form As MainForm = StartForm()
+        Using drive As New DriveProcess("4001=52429", "4002=16708", "4003=9", "4004=32768", "4005=5", "4008=129"), form As MainForm = StartForm()
             Assert.True(PumpUntil(Function() form.LabelCurrentPosition.Text = "12.3 mm"))
             Assert.StartsWith("8 Registers in", form.LabelPollInformation.Text)
             Assert.True(form.PilotLightPositiveLimit.Value AndAlso form.PilotLightestopFault.Value)

@@ -47,7 +47,6 @@ Friend NotInheritable Class DriveProcess
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Drive.HasExited Then Drive.Kill()
         Drive.WaitForExit()
-        Drive.Dispose()
     End Sub
 End Class
 
