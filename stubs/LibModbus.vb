@@ -1,7 +1,7 @@
 ' Stand-in for an outside part: the calls of Debian's libmodbus (libmodbus.so.5) that the driver
 ' stand-ins and the drive stand-in use, declared from libmodbus-dev's modbus.h.
 Friend Module LibModbus
-    Private Const Library As String = "libmodbus.so.5"
+    Friend Const Library As String = "libmodbus.so.5"
 
     <DllImport(Library, SetLastError:=True)>
     Friend Function modbus_new_tcp(ip_address As String, port As Integer) As IntPtr

@@ -5,7 +5,6 @@
 ' 19200 8N1. REGISTER=VALUE sets an input register (4001-4009) before it serves. Each write to a
 ' holding register (14001-14016) is printed as one line REGISTER=VALUE.
 Module Drive
-    Private Const Library As String = "libmodbus.so.5"
     Private Const FirstInput As Integer = 4000
     Private Const FirstHolding As Integer = 14000
 
