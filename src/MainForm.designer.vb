@@ -755,7 +755,7 @@ Partial Class MainForm
         Me.LabelCurrentPosition.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelCurrentPosition.Location = New System.Drawing.Point(7, 17)
         Me.LabelCurrentPosition.Name = "LabelCurrentPosition"
-        Me.LabelCurrentPosition.Size = New System.Drawing.Size(215, 13)
+        Me.LabelCurrentPosition.Size = New System.Drawing.Size(215, 17)
         Me.LabelCurrentPosition.TabIndex = 65
         Me.LabelCurrentPosition.Text = "Unknown"
         Me.ToolTip1.SetToolTip(Me.LabelCurrentPosition, "Register 4001-4002")
