@@ -212,8 +212,11 @@ Partial Public Class MainForm
         TextBoxBaud.Text = ModbusRTUCom1.BaudRate
         TextBoxPortName.Text = ModbusRTUCom1.PortName
         TextBoxSA.Text = ModbusRTUCom1.StationAddress
-        ' Requires ComboBoxMotionType to have at least one item, or setting index 0 throws.
+        ' Requires ComboBoxMotionType to have at least one item, or setting index 0 throws. The
+        ' designer has already selected index 0, so no change event follows: the targets are sent
+        ' here, to the drive that the boxes above now name.
         ComboBoxMotionType.SelectedIndex = 0
+        UpdateTargets()
 
         'init connection
         Try

@@ -13,7 +13,7 @@ Namespace AdvancedHMIDrivers
         Public Property SynchronizingObject As ISynchronizeInvoke
 
         ''' <summary>
-        ''' While True the driver's communication is stopped: the open link is closed.
+        ''' Set True, it closes the open link; the next Read or Write opens it again.
         ''' </summary>
         Public Property DisableSubscriptions As Boolean
             Get

@@ -8,6 +8,8 @@ Public Class MainFormTests
     Public Sub StartReadsTheStatusOrShowsDisconnected()
         Using drive As New DriveProcess("4003=9"), form As MainForm = StartForm()
             Assert.Equal("Connected", form.LabelConnectionStatus.Text)
+            Assert.Equal("14003=0", drive.NextLine())
+            Assert.True(drive.WaitFor("14014=0"))
             Assert.Equal("Enabled", form.ButtonEnable.Text)
             Assert.Equal("Software Stop Enabled", form.ButtonSoftwareStop.Text)
             Assert.StartsWith("Version ", form.LabelApplicationVersion.Text)
@@ -23,7 +25,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub CommandButtonsWriteTheWholeWordAndCheckIt()
-        Using drive As New DriveProcess(), form As MainForm = StartForm()
+        Using drive As New DriveProcess(), form As MainForm = StartForm(drive)
             form.ButtonEnable.PerformClick()
             Assert.Equal("14001=1", drive.NextLine())
             form.ButtonHome.PerformClick()
@@ -58,7 +60,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub MoveSelectWritesItsNumber()
-        Using drive As New DriveProcess(), form As MainForm = StartForm()
+        Using drive As New DriveProcess(), form As MainForm = StartForm(drive)
             form.ComboBoxMoveSelect.SelectedIndex = 3
             Assert.Equal("14002=3", drive.NextLine())
         End Using
@@ -66,7 +68,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub TargetsAreSplitIntoLowAndHighWords()
-        Using drive As New DriveProcess(), form As MainForm = StartForm()
+        Using drive As New DriveProcess(), form As MainForm = StartForm(drive)
             form.TextBoxPosition.Text = "-1"
             Assert.Equal("14003=0", drive.NextLine())
             Assert.Equal("14004=49024", drive.NextLine())
@@ -79,7 +81,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub OutputsArePackedIntoOneRegister()
-        Using drive As New DriveProcess(), form As MainForm = StartForm()
+        Using drive As New DriveProcess(), form As MainForm = StartForm(drive)
             form.CheckBoxOutput1.Checked = True
             Assert.Equal("14016=1", drive.NextLine())
             form.CheckBoxOutput3.Checked = True

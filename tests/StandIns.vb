@@ -52,13 +52,15 @@ End Class
 
 Friend Module Program
     ''' <summary>
-    ''' MainForm as the start makes it, pointed at 127.0.0.1, shown so that Load runs.
+    ''' MainForm as the start makes it, pointed at 127.0.0.1, shown so that Load runs; given the
+    ''' drive, the targets that Load sends it are skipped.
     ''' </summary>
-    Friend Function StartForm() As MainForm
+    Friend Function StartForm(Optional drive As DriveProcess = Nothing) As MainForm
         Dim form As New MainForm()
         form.ModbusTCPCom1.IPAddress = "127.0.0.1"
         form.Show()
         Application.DoEvents()
+        If drive IsNot Nothing Then drive.WaitFor("14014=0")
         Return form
     End Function
 
