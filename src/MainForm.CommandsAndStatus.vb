@@ -13,7 +13,7 @@ Partial Public Class MainForm
         Me.Hide()
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonEnable.Click
+    Private Sub ButtonEnable_Click(sender As System.Object, e As System.EventArgs) Handles ButtonEnable.Click
         Dim totalCommand As Int32
 
         ' Only bit &H1 is toggled. The button text and colour follow the new state before the
@@ -56,7 +56,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSoftwareStop.Click
+    Private Sub ButtonSoftwareStop_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSoftwareStop.Click
         Dim totalCommand As Int32
 
         If (swStopBit And &H8) = &H8 Then
@@ -272,14 +272,14 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxBaud.TextChanged
+    Private Sub TextBoxBaud_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxBaud.TextChanged
         Try
             ModbusRTUCom1.BaudRate = Convert.ToInt32(TextBoxBaud.Text)
         Catch
         End Try
     End Sub
 
-    Private Sub TextBox1_TextChanged_1(sender As System.Object, e As System.EventArgs) Handles TextBoxPortName.TextChanged
+    Private Sub TextBoxPortName_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBoxPortName.TextChanged
         Try
             ModbusRTUCom1.PortName = TextBoxPortName.Text
         Catch
@@ -308,7 +308,7 @@ Partial Public Class MainForm
     ''' Runs on each TimerCheckStatus tick. The Static busy flag makes a tick that arrives while a
     ''' poll is still running do nothing, so polls never overlap.
     ''' </summary>
-    Private Sub TimerCheckSWStop_Tick(sender As System.Object, e As System.EventArgs) Handles TimerCheckStatus.Tick
+    Private Sub TimerCheckStatus_Tick(sender As System.Object, e As System.EventArgs) Handles TimerCheckStatus.Tick
         Static busy As Boolean
         Dim currentBit, enByte, swByte, homeByte, moBrk, hicBit As Int32
         Dim str() As String

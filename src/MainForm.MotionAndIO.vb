@@ -471,7 +471,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' A change of motion type resends every target along with the new motion type.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxMotionType.SelectedIndexChanged
+    Private Sub ComboBoxMotionType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBoxMotionType.SelectedIndexChanged
         UpdateTargets()
     End Sub
 
