@@ -310,7 +310,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub TimerCheckStatus_Tick(sender As System.Object, e As System.EventArgs) Handles TimerCheckStatus.Tick
         Static busy As Boolean
-        Dim currentBit, enByte, swByte, homeByte, moBrk, hicBit As Int32
+        Dim hostInControlBit, enByte, inMotionByte, homeByte, moBrk, estopBit As Int32
         Dim str() As String
         If busy = False Then
             busy = True
@@ -362,17 +362,17 @@ Partial Public Class MainForm
             End If
 
             'toggle bits by reading registers
-            hicBit = Convert.ToInt32(str(0)) And &H8
+            estopBit = Convert.ToInt32(str(0)) And &H8
             enByte = Convert.ToInt32(str(0)) And &H1
             homeByte = Convert.ToInt32(str(0)) And &H2
-            swByte = Convert.ToInt32(str(0)) And &H4
+            inMotionByte = Convert.ToInt32(str(0)) And &H4
             moBrk = Convert.ToInt32(str(1)) And &H10
             ' Host in control is bit 15 (&H8000) of the second status word. All the other flags
             ' come from the low bits.
-            currentBit = Convert.ToInt32(str(1)) And &H8000
+            hostInControlBit = Convert.ToInt32(str(1)) And &H8000
 
             'motion Estop
-            If hicBit > 0 Then
+            If estopBit > 0 Then
                 PilotLightESTOP.Value = True
             Else
                 PilotLightESTOP.Value = False
@@ -390,7 +390,7 @@ Partial Public Class MainForm
                 PilotLightHomed.Value = False
             End If
             'motion in progress
-            If swByte > 0 Then
+            If inMotionByte > 0 Then
                 PilotLightInMotion.Value = True
             Else
                 PilotLightInMotion.Value = False
@@ -402,7 +402,7 @@ Partial Public Class MainForm
                 PilotLightBrake.Value = True
             End If
             'host in Control
-            If currentBit > 0 Then
+            If hostInControlBit > 0 Then
                 PilotLightHostInControl.Value = True
             Else
                 PilotLightHostInControl.Value = False

@@ -12,44 +12,44 @@ Partial Public Class MainForm
     ''' A bit that is set turns its light on, and a clear bit turns it off.
     ''' </summary>
     Private Sub CheckFaults()
-        Dim RawDigitalInputs() As String = New String() {String.Empty, String.Empty}
+        Dim RawFaults() As String = New String() {String.Empty, String.Empty}
         Dim PL, NL, ES, PE, F, C, DT, OV, UV, FE, IT, SC, W As Integer
         If (RadioButtonModbusTCP.Checked) Then
             Try
-                RawDigitalInputs = ModbusTCPCom1.Read("304005", 2)
+                RawFaults = ModbusTCPCom1.Read("304005", 2)
                 ' The counter advances by the number of registers read, and only on a successful
                 ' read.
                 PollInfoCounter += 2
             Catch ex As Exception
                 ' A failed read is replaced with zeros, so every fault light is cleared rather
                 ' than left at its last state.
-                RawDigitalInputs = {"0", "0"}
+                RawFaults = {"0", "0"}
             End Try
         ElseIf (RadioButtonModbusRTU.Checked) Then
             Try
-                RawDigitalInputs = ModbusRTUCom1.Read("304005", 2)
+                RawFaults = ModbusRTUCom1.Read("304005", 2)
                 PollInfoCounter += 2
             Catch ex As Exception
-                RawDigitalInputs = {"0", "0"}
+                RawFaults = {"0", "0"}
             End Try
         End If
 
         ' Each mask is built from a binary string, so "1" tests bit 0 and "10000000000000" tests
         ' bit 13. Bit 6 is not decoded, and DT starts at bit 7. Only the first of the two words
         ' read is used.
-        PL = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("1", 2)
-        NL = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("10", 2)
-        ES = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("100", 2)
-        PE = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("1000", 2)
-        F = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("10000", 2)
-        C = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("100000", 2)
-        DT = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("10000000", 2)
-        OV = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("100000000", 2)
-        UV = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("1000000000", 2)
-        FE = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("10000000000", 2)
-        IT = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("100000000000", 2)
-        SC = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("1000000000000", 2)
-        W = Convert.ToInt32(RawDigitalInputs(0)) And Convert.ToInt32("10000000000000", 2)
+        PL = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("1", 2)
+        NL = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("10", 2)
+        ES = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("100", 2)
+        PE = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("1000", 2)
+        F = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("10000", 2)
+        C = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("100000", 2)
+        DT = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("10000000", 2)
+        OV = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("100000000", 2)
+        UV = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("1000000000", 2)
+        FE = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("10000000000", 2)
+        IT = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("100000000000", 2)
+        SC = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("1000000000000", 2)
+        W = Convert.ToInt32(RawFaults(0)) And Convert.ToInt32("10000000000000", 2)
 
         If (PL > 0) Then
             PilotLightPositiveLimit.Value = True
