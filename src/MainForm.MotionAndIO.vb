@@ -562,11 +562,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub PictureBoxModbus_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxModbus.Click
+    Private Sub PictureBoxVendor_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxVendor.Click
         System.Diagnostics.Process.Start("http://www.actuator-vendor.example/")
     End Sub
 
-    Private Sub PictureBox1_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBoxModbus_Click(sender As System.Object, e As System.EventArgs) Handles PictureBoxModbus.Click
         System.Diagnostics.Process.Start("http://www.modbus.org/docs/Modbus_Application_Protocol_V1_1b.pdf")
     End Sub
 End Class

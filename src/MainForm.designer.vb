@@ -89,8 +89,8 @@ Partial Class MainForm
         Me.CheckBoxInput2 = New System.Windows.Forms.CheckBox()
         Me.CheckBoxInput1 = New System.Windows.Forms.CheckBox()
         Me.Label16 = New System.Windows.Forms.Label()
+        Me.PictureBoxVendor = New System.Windows.Forms.PictureBox()
         Me.PictureBoxModbus = New System.Windows.Forms.PictureBox()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.LabelPollInformation = New System.Windows.Forms.Label()
         Me.Label17 = New System.Windows.Forms.Label()
@@ -104,8 +104,8 @@ Partial Class MainForm
         Me.Panel1.SuspendLayout()
         Me.PanelFaults.SuspendLayout()
         Me.Panel2.SuspendLayout()
+        CType(Me.PictureBoxVendor, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBoxModbus, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel3.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -1197,31 +1197,31 @@ Partial Class MainForm
         Me.Label16.TabIndex = 64
         Me.Label16.Text = "Drive Digital Inputs"
         '
+        'PictureBoxVendor
+        '
+        Me.PictureBoxVendor.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PictureBoxVendor.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBoxVendor.Image = My.Resources.Resources.tolologo2cspot_hrpc
+        Me.PictureBoxVendor.InitialImage = My.Resources.Resources.tolologo2cspot_hrpc
+        Me.PictureBoxVendor.Location = New System.Drawing.Point(733, 484)
+        Me.PictureBoxVendor.Name = "PictureBoxVendor"
+        Me.PictureBoxVendor.Size = New System.Drawing.Size(340, 70)
+        Me.PictureBoxVendor.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBoxVendor.TabIndex = 71
+        Me.PictureBoxVendor.TabStop = False
+        '
         'PictureBoxModbus
         '
         Me.PictureBoxModbus.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PictureBoxModbus.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBoxModbus.Image = My.Resources.Resources.tolologo2cspot_hrpc
-        Me.PictureBoxModbus.InitialImage = My.Resources.Resources.tolologo2cspot_hrpc
-        Me.PictureBoxModbus.Location = New System.Drawing.Point(733, 484)
+        Me.PictureBoxModbus.Image = My.Resources.Resources.modbus_logo
+        Me.PictureBoxModbus.InitialImage = My.Resources.Resources.modbus_logo
+        Me.PictureBoxModbus.Location = New System.Drawing.Point(387, 484)
         Me.PictureBoxModbus.Name = "PictureBoxModbus"
         Me.PictureBoxModbus.Size = New System.Drawing.Size(340, 70)
         Me.PictureBoxModbus.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBoxModbus.TabIndex = 71
+        Me.PictureBoxModbus.TabIndex = 72
         Me.PictureBoxModbus.TabStop = False
-        '
-        'PictureBox1
-        '
-        Me.PictureBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox1.Image = My.Resources.Resources.modbus_logo
-        Me.PictureBox1.InitialImage = My.Resources.Resources.modbus_logo
-        Me.PictureBox1.Location = New System.Drawing.Point(387, 484)
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.Size = New System.Drawing.Size(340, 70)
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox1.TabIndex = 72
-        Me.PictureBox1.TabStop = False
         '
         'Panel3
         '
@@ -1271,8 +1271,8 @@ Partial Class MainForm
         Me.ClientSize = New System.Drawing.Size(1085, 588)
         Me.Controls.Add(Me.LabelApplicationVersion)
         Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.PictureBoxModbus)
+        Me.Controls.Add(Me.PictureBoxVendor)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.PanelFaults)
         Me.Controls.Add(Me.Panel1)
@@ -1303,8 +1303,8 @@ Partial Class MainForm
         Me.PanelFaults.PerformLayout()
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
+        CType(Me.PictureBoxVendor, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBoxModbus, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
         Me.ResumeLayout(False)

@@ -24,8 +24,8 @@ Partial Public Class MainForm
     Friend WithEvents CheckBoxInput2 As Windows.Forms.CheckBox
     Friend WithEvents CheckBoxInput1 As Windows.Forms.CheckBox
     Friend WithEvents Label16 As Windows.Forms.Label
+    Friend WithEvents PictureBoxVendor As Windows.Forms.PictureBox
     Friend WithEvents PictureBoxModbus As Windows.Forms.PictureBox
-    Friend WithEvents PictureBox1 As Windows.Forms.PictureBox
     Friend WithEvents Panel3 As Windows.Forms.Panel
     Friend WithEvents LabelPollInformation As Windows.Forms.Label
     Friend WithEvents Label17 As Windows.Forms.Label

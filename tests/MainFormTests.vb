@@ -13,8 +13,8 @@ Public Class MainFormTests
             Assert.Equal("Enabled", form.ButtonEnable.Text)
             Assert.Equal("Software Stop Enabled", form.ButtonSoftwareStop.Text)
             Assert.StartsWith("Version ", form.LabelApplicationVersion.Text)
-            Assert.NotNull(form.PictureBox1.Image)
             Assert.NotNull(form.PictureBoxModbus.Image)
+            Assert.NotNull(form.PictureBoxVendor.Image)
         End Using
         Using form As MainForm = StartForm()
             Assert.Equal("Disconnected", form.LabelConnectionStatus.Text)
