@@ -221,7 +221,7 @@ Partial Public Class MainForm
         'init connection
         Try
             'init register value
-            str = CType(ModbusTCPCom1, ModbusBase).Read("304003")
+            str = ModbusTCPCom1.Read("304003")
             PanelConnection.BackColor = Color.Green
             LabelConnectionStatus.Text = "Connected"
             TimerCheckStatus.Enabled = True
@@ -334,7 +334,7 @@ Partial Public Class MainForm
             'read status register
             If RadioButtonModbusTCP.Checked = True Then
                 Try
-                    str = CType(ModbusTCPCom1, ModbusBase).Read("304003", 2)
+                    str = ModbusTCPCom1.Read("304003", 2)
                     PanelConnection.BackColor = Color.Green
                     LabelConnectionStatus.Text = "Connected"
                     PollInfoCounter += 2
@@ -349,7 +349,7 @@ Partial Public Class MainForm
                 End Try
             ElseIf RadioButtonModbusRTU.Checked = True Then
                 Try
-                    str = CType(ModbusRTUCom1, ModbusBase).Read("304003", 2)
+                    str = ModbusRTUCom1.Read("304003", 2)
                     PanelConnection.BackColor = Color.Green
                     LabelConnectionStatus.Text = "Connected"
                     PollInfoCounter += 2
@@ -433,7 +433,7 @@ Partial Public Class MainForm
             If RadioButtonModbusTCP.Checked = True Then
                 'default register
                 Try
-                    str = CType(ModbusTCPCom1, ModbusBase).Read("304001", 2)
+                    str = ModbusTCPCom1.Read("304001", 2)
                     ' A successful position read re-enables the timer, which restarts polling
                     ' after an earlier failure.
                     TimerCheckStatus.Enabled = True
@@ -443,7 +443,7 @@ Partial Public Class MainForm
                 End Try
             ElseIf RadioButtonModbusRTU.Checked = True Then
                 Try
-                    str = CType(ModbusRTUCom1, ModbusBase).Read("304001", 2)
+                    str = ModbusRTUCom1.Read("304001", 2)
                     TimerCheckStatus.Enabled = True
                     PollInfoCounter += 2
                 Catch

@@ -271,11 +271,11 @@ Partial Public Class MainForm
             ' two 16-bit registers without any numeric conversion. For example, 1.0 is &H3F800000,
             ' which gives LowWord 0 and HighWord 16256.
             DoubleWordData = BitConverter.ToInt32(Floats, 0)
-            LowWord = CInt(DoubleWordData And &HFFFF)
+            LowWord = DoubleWordData And &HFFFF
             ' The shift binds tighter than And, so this is (DoubleWordData >> 16) And &HFFFF. The
             ' mask keeps the result between 0 and 65535 even when the sign bit is set. For
             ' example, -1.0 (&HBF800000) gives HighWord 49024.
-            HighWord = CInt(DoubleWordData >> 16 And &HFFFF)
+            HighWord = DoubleWordData >> 16 And &HFFFF
             If (RadioButtonModbusTCP.Checked) Then
                 Try
                     ' The low word goes to the lower address and the high word to the next. The
@@ -316,8 +316,8 @@ Partial Public Class MainForm
         Try  'Velocity
             Floats = BitConverter.GetBytes(Convert.ToSingle(TextBoxVelocity.Text))
             DoubleWordData = BitConverter.ToInt32(Floats, 0)
-            LowWord = CInt(DoubleWordData And &HFFFF)
-            HighWord = CInt(DoubleWordData >> 16 And &HFFFF)
+            LowWord = DoubleWordData And &HFFFF
+            HighWord = DoubleWordData >> 16 And &HFFFF
             If (RadioButtonModbusTCP.Checked) Then
                 Try
                     ModbusTCPCom1.Write("414005", LowWord.ToString)
@@ -347,8 +347,8 @@ Partial Public Class MainForm
         Try  'Accel
             Floats = BitConverter.GetBytes(Convert.ToSingle(TextBoxAccel.Text))
             DoubleWordData = BitConverter.ToInt32(Floats, 0)
-            LowWord = CInt(DoubleWordData And &HFFFF)
-            HighWord = CInt(DoubleWordData >> 16 And &HFFFF)
+            LowWord = DoubleWordData And &HFFFF
+            HighWord = DoubleWordData >> 16 And &HFFFF
             If (RadioButtonModbusTCP.Checked) Then
                 Try
                     ModbusTCPCom1.Write("414007", LowWord.ToString)
@@ -378,8 +378,8 @@ Partial Public Class MainForm
         Try  'Decel
             Floats = BitConverter.GetBytes(Convert.ToSingle(TextBoxDecel.Text))
             DoubleWordData = BitConverter.ToInt32(Floats, 0)
-            LowWord = CInt(DoubleWordData And &HFFFF)
-            HighWord = CInt(DoubleWordData >> 16 And &HFFFF)
+            LowWord = DoubleWordData And &HFFFF
+            HighWord = DoubleWordData >> 16 And &HFFFF
             If (RadioButtonModbusTCP.Checked) Then
                 Try
                     ModbusTCPCom1.Write("414009", LowWord.ToString)
@@ -409,8 +409,8 @@ Partial Public Class MainForm
         Try   'Force
             Floats = BitConverter.GetBytes(Convert.ToSingle(TextBoxForce.Text))
             DoubleWordData = BitConverter.ToInt32(Floats, 0)
-            LowWord = CInt(DoubleWordData And &HFFFF)
-            HighWord = CInt(DoubleWordData >> 16 And &HFFFF)
+            LowWord = DoubleWordData And &HFFFF
+            HighWord = DoubleWordData >> 16 And &HFFFF
             If (RadioButtonModbusTCP.Checked) Then
                 Try
                     ModbusTCPCom1.Write("414011", LowWord.ToString)
