@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules of the Modbus drivers that every job rests on: the address rule, signed reads and
+''' The rules of the Modbus drivers that the form rests on: the address rule, signed reads and
 ''' low-16-bit writes, and failures that throw.
 ''' </summary>
 Public Class DriverTests

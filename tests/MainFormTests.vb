@@ -1,6 +1,6 @@
 ''' <summary>
-''' One test a job of MainForm, through the form as the program joins it, against the drive
-''' stand-in.
+''' One test for each thing that MainForm does, through the form as the program joins it,
+''' against the drive stand-in.
 ''' </summary>
 Public Class MainFormTests
 
