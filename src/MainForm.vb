@@ -33,19 +33,13 @@ Partial Public Class MainForm
     Friend WithEvents ToolTip1 As Windows.Forms.ToolTip
     Friend WithEvents LabelApplicationVersion As Windows.Forms.Label
 
-    ' Setup variables for drive inputs and ouputs
+    ' Setup variables for drive inputs and outputs
     Private enabledBit As Integer
-    ''' <summary>
-    ''' Like enabledBit, these hold 0 until they are assigned.
-    ''' </summary>
     Private swStopBit As Integer
     Private startMotBit As Integer
     Private homeBit As Integer
     Private stopMotBit As Integer
 
-    ''' <summary>
-    ''' Starts at 0.
-    ''' </summary>
     Private PollInfoCounter As Integer
 
     ''' <summary>
